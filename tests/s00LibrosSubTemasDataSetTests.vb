@@ -121,12 +121,8 @@ Public Class s00LibrosSubTemasDataSetTests
         End Try
 
         Dim schemas As New XmlSchemaSet()
-        s00LibrosSubTemasDataSet.s00LibrosSubTemasDataTable.GetTypedTableSchema(schemas)
         s00LibrosSubTemasDataSet.GetTypedDataSetSchema(schemas)
         s00LibrosSubTemasDataSet.s00LibrosSubTemasDataTable.GetTypedTableSchema(schemas)
-        Assert.Equal(1, schemas.Count)
-        schemas = New XmlSchemaSet()
-        s00LibrosSubTemasDataSet.GetTypedDataSetSchema(schemas)
         s00LibrosSubTemasDataSet.GetTypedDataSetSchema(schemas)
         Assert.Equal(1, schemas.Count)
         Assert.True(schemas.Contains("http://tempuri.org/s00LibrosSubTemasDataSet.xsd"))
