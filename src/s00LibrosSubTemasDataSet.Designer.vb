@@ -405,11 +405,11 @@ Partial Public Class s00LibrosSubTemasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Adds00LibrosSubTemasRow(ByVal CodSub As Integer, ByVal nTema As Short, ByVal cDescrip As String, ByVal FeGr As Date, ByVal SucGr As Byte, ByVal OpeGr As String) As s00LibrosSubTemasRow
-            Dim rows0LibrosSubTemas As s00LibrosSubTemasRow = CType(Me.NewRow,s00LibrosSubTemasRow)
+            Dim rows00LibrosSubTemasRow As s00LibrosSubTemasRow = CType(Me.NewRow,s00LibrosSubTemasRow)
             Dim columnValuesArray() As Object = New Object() {CodSub, nTema, cDescrip, FeGr, SucGr, OpeGr}
-            rows0LibrosSubTemas.ItemArray = columnValuesArray
-            Me.Rows.Add(rows0LibrosSubTemas)
-            Return rows0LibrosSubTemas
+            rows00LibrosSubTemasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rows00LibrosSubTemasRow)
+            Return rows00LibrosSubTemasRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
